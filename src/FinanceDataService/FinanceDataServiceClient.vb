@@ -1339,8 +1339,8 @@ Namespace FinanceDataService
             Return MyBase.Channel.VAFinancialTransaction(Transaction)
         End Function
         
-        Public Function ZendadexFinancialTransaction(ByVal Transaction As System.Collections.Generic.List(Of Crossroads.Model.AccountingTransaction.AccountingTransactionAl)) As Crossroads.Model.ResponseTransaction Implements FinanceDataService.IFinanceDataService.ZendadexFinancialTransaction
-            Return MyBase.Channel.ZendadexFinancialTransaction(Transaction)
+        Public Function AlabamaFinancialTransaction(ByVal Transaction As System.Collections.Generic.List(Of Crossroads.Model.AccountingTransaction.AccountingTransactionAl)) As Crossroads.Model.ResponseTransaction Implements FinanceDataService.IFinanceDataService.AlabamaFinancialTransaction
+            Return MyBase.Channel.AlabamaFinancialTransaction(Transaction)
         End Function
         
         ''' <summary>

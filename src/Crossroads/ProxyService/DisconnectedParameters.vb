@@ -93,8 +93,8 @@ End Class
 ''' </summary>
 Public Class OfflineInfo
     Private _databaseConnectionString As String
-    Private _offlineServerFileName As String = Configuration.ConfigurationManager.AppSettings.Item("OfflineServerFileName")
-    Private _hubFileName As String = Configuration.ConfigurationManager.AppSettings.Item("IsHubServerFileName")
+    Private _offlineServerFileName As String = System.Configuration.ConfigurationManager.AppSettings.Item("OfflineServerFileName")
+    Private _hubFileName As String = System.Configuration.ConfigurationManager.AppSettings.Item("IsHubServerFileName")
     Private _disconnectedServerId As Integer
     Private _webServicesLocation As String
     Private _offlineServerName As String

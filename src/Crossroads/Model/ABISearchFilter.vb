@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ABISearchFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ACHPaymentRequestToScannedDocument
+End Class
+
+End Namespace

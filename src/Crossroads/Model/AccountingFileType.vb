@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AccountingFileType
+End Class
+
+End Namespace

@@ -1,0 +1,11 @@
+Namespace Crossroads.Model
+
+Public Class AccountingTransaction
+    Public Class AccountingTransactionAl
+    End Class
+
+    Public Class AccountingTransactionVA
+    End Class
+End Class
+
+End Namespace

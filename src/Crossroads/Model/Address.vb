@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Address
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AdjunctDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AdjunctProgram
+End Class
+
+End Namespace

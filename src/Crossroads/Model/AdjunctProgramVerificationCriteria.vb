@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AdjunctProgramVerificationCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AdjunctProgramVerificationResponse
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AlertFamily
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AlertVendor
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Algorithm
+End Class
+
+End Namespace

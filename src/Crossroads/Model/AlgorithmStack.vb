@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AlgorithmStack
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AlternateUnitOfMeasure
+End Class
+
+End Namespace

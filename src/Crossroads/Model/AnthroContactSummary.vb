@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AnthroContactSummary
+End Class
+
+End Namespace

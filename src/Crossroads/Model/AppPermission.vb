@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppPermission
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppRole
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppRoleAppPermissionAccessLevel
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppRoletoStaffTrainingType
+End Class
+
+End Namespace

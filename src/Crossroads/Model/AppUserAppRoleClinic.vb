@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserAppRoleClinic
+End Class
+
+End Namespace

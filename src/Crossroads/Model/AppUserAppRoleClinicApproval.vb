@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserAppRoleClinicApproval
+End Class
+
+End Namespace

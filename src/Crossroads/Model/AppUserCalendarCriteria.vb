@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserCalendarCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserCalendarCriteriaDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserSearchFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserSetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppUserType
+End Class
+
+End Namespace

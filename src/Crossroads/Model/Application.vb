@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Application
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Appointment
+End Class
+
+End Namespace

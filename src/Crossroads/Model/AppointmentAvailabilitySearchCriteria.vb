@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentAvailabilitySearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentICSExport
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentSearchCriteriaBase
+End Class
+
+End Namespace

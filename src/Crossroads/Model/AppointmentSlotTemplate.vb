@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentSlotTemplate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentSlotTemplateTimeSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentSlotTemplateTimeSlotLanguage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentTemplateImport
+End Class
+
+End Namespace

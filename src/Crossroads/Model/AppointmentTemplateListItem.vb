@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentTemplateListItem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentTiming
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AppointmentType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ArbitraryParticipationSearchFilter
+End Class
+
+End Namespace

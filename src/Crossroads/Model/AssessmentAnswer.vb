@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssessmentAnswer
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssessmentQuestion
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssessmentQuestionAnswer
+End Class
+
+End Namespace

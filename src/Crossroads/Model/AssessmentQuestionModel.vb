@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssessmentQuestionModel
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Asset
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssetEndDateConflictDetails
+End Class
+
+End Namespace

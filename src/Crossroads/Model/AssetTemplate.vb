@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssetTemplate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssetTemplateTimeSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AssociatedLocationStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AttachmentsList
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AuditDetails
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AutoBenefitsBatchIssuance
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AutomatedProcessingTask
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class AutomatedProcessingType
+End Class
+
+End Namespace

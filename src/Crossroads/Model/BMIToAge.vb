@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BMIToAge
+End Class
+
+End Namespace

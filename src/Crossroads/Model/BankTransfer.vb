@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BankTransfer
+End Class
+
+End Namespace

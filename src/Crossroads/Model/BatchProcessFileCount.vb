@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BatchProcessFileCount
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BatchProcessLog
+End Class
+
+End Namespace

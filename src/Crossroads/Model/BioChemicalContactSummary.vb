@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BioChemicalContactSummary
+End Class
+
+End Namespace

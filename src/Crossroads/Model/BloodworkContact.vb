@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BloodworkContact
+End Class
+
+End Namespace

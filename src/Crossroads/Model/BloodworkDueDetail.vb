@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BloodworkDueDetail
+End Class
+
+End Namespace

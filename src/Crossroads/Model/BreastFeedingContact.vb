@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastFeedingContact
+End Class
+
+End Namespace

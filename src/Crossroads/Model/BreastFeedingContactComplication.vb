@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastFeedingContactComplication
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastFeedingPeerCounseling
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastPumpIssuanceAnswer
+End Class
+
+End Namespace

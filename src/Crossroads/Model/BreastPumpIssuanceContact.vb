@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastPumpIssuanceContact
+End Class
+
+End Namespace

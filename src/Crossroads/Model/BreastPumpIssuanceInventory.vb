@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastPumpIssuanceInventory
+End Class
+
+End Namespace

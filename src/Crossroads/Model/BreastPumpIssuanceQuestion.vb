@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastPumpIssuanceQuestion
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class BreastPumpIssuanceQuestionAnswer
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CAPOrderData
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CallListCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CardDeactivation
+End Class
+
+End Namespace

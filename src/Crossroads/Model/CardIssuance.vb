@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CardIssuance
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CardholderSearchResult
+End Class
+
+End Namespace

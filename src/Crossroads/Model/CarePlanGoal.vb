@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CarePlanGoal
+End Class
+
+End Namespace

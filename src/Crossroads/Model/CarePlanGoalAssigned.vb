@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CarePlanGoalAssigned
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CarePlanStatement
+End Class
+
+End Namespace

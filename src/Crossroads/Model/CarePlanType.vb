@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CarePlanType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseAppeal
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseFairHearing
+End Class
+
+End Namespace

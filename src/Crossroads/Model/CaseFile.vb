@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseFile
+End Class
+
+End Namespace

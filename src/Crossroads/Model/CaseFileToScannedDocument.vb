@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseFileToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseInvestigation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseInvestigator
+End Class
+
+End Namespace

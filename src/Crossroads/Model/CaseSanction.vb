@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseSanction
+End Class
+
+End Namespace

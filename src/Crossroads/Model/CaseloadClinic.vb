@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadClinic
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadLocalAgency
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadStateAgency
+End Class
+
+End Namespace

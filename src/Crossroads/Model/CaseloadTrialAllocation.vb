@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadTrialAllocation
+End Class
+
+End Namespace

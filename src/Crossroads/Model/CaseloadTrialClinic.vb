@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadTrialClinic
+End Class
+
+End Namespace

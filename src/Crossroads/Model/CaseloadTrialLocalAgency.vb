@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadTrialLocalAgency
+End Class
+
+End Namespace

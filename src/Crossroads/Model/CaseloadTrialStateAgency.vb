@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CaseloadTrialStateAgency
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CatHelper
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Certification
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationExtension
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationExtensionStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationHistoryItem
+End Class
+
+End Namespace

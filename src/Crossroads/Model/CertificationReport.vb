@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationReport
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationSignature
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CertificationTermination
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChartofAccountsCategory
+End Class
+
+End Namespace

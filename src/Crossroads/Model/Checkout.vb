@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Checkout
+End Class
+
+End Namespace

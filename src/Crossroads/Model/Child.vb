@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Child
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChildAnthropometricContact
+End Class
+
+End Namespace

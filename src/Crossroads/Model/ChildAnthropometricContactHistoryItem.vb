@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChildAnthropometricContactHistoryItem
+End Class
+
+End Namespace

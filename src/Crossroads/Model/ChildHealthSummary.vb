@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChildHealthSummary
+End Class
+
+End Namespace

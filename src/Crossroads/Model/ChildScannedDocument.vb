@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChildScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ChildSocialContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Clinic
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicAppointmentSummary
+End Class
+
+End Namespace

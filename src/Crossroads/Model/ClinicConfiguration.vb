@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicConfiguration
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicContactPerson
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicContactPersonToPhone
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicDefaultHoursOfOperation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicDefaultWorkingDay
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicFunctionOrder
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicHoursOfOperation
+End Class
+
+End Namespace

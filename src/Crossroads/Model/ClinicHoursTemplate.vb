@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicHoursTemplate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicHoursTemplateTimeSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoring
+End Class
+
+End Namespace

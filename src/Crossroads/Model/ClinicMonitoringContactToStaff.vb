@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoringContactToStaff
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoringTask
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoringToMonitoringFunctionalArea
+End Class
+
+End Namespace

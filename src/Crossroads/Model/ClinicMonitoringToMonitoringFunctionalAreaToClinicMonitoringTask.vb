@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoringToMonitoringFunctionalAreaToClinicMonitoringTask
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicMonitoringToScannedDocument
+End Class
+
+End Namespace

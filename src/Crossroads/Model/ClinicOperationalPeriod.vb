@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicOperationalPeriod
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicRoom
+End Class
+
+End Namespace

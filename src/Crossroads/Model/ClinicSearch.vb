@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicSearch
+End Class
+
+End Namespace

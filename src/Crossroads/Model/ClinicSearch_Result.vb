@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicSearch_Result
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicToAddress
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ClinicToPhone
+End Class
+
+End Namespace

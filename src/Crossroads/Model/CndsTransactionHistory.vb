@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CndsTransactionHistory
+End Class
+
+End Namespace

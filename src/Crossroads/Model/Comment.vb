@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Comment
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommentThread
+End Class
+
+End Namespace

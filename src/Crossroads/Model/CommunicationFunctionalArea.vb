@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationFunctionalArea
+End Class
+
+End Namespace

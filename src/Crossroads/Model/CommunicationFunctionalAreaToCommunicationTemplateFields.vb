@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationFunctionalAreaToCommunicationTemplateFields
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationQueue
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationQueueFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationResults
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationTemplate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationTemplateContent
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationTemplateFieldHeader
+End Class
+
+End Namespace

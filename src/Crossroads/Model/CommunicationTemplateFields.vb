@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationTemplateFields
+End Class
+
+End Namespace

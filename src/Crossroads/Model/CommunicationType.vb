@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CommunicationType
+End Class
+
+End Namespace

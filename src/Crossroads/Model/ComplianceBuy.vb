@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuy
+End Class
+
+End Namespace

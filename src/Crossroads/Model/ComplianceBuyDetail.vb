@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuyDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuyEBTRedemptionTransaction
+End Class
+
+End Namespace

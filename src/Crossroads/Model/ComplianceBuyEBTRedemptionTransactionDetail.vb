@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuyEBTRedemptionTransactionDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuyFoodInstrumentDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuySearchFilter
+End Class
+
+End Namespace

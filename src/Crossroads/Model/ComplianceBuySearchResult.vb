@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuySearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ComplianceBuyToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Configuration
+End Class
+
+End Namespace

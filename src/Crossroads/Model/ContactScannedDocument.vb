@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ContactScannedDocument
+End Class
+
+End Namespace

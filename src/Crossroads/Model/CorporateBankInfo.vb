@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CorporateBankInfo
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class County
+End Class
+
+End Namespace

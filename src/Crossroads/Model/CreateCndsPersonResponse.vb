@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CreateCndsPersonResponse
+End Class
+
+End Namespace

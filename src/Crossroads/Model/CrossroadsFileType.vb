@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CrossroadsFileType
+End Class
+
+End Namespace

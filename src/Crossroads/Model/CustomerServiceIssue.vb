@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CustomerServiceIssue
+End Class
+
+End Namespace

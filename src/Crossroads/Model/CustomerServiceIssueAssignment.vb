@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CustomerServiceIssueAssignment
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CustomerServiceIssueParty
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CustomerServiceIssueSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class CustomerServiceIssueToScannedDocument
+End Class
+
+End Namespace

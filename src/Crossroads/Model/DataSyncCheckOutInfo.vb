@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DataSyncCheckOutInfo
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DelayedSignatureFMFoodInstrumentFMParticipation
+End Class
+
+End Namespace

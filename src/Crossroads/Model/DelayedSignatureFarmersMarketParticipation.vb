@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DelayedSignatureFarmersMarketParticipation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DelayedSignatureFoodInstrumentParticipation
+End Class
+
+End Namespace

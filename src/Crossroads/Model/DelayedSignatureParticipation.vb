@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DelayedSignatureParticipation
+End Class
+
+End Namespace

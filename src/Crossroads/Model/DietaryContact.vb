@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DietaryContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DisassociateParticipant
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DualParticipationSearchFilter
+End Class
+
+End Namespace

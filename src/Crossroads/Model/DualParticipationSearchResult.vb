@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DualParticipationSearchResult
+End Class
+
+End Namespace

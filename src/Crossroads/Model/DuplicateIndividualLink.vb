@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DuplicateIndividualLink
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DuplicateIndividualValidation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class DuplicateOwner
+End Class
+
+End Namespace

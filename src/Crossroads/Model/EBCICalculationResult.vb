@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBCICalculationResult
+End Class
+
+End Namespace

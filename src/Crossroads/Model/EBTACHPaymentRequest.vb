@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTACHPaymentRequest
+End Class
+
+End Namespace

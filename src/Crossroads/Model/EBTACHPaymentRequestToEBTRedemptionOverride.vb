@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTACHPaymentRequestToEBTRedemptionOverride
+End Class
+
+End Namespace

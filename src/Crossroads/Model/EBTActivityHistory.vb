@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTActivityHistory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTAdjustBenefitsRequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTBenefitActivity
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTBenefitActivityFile
+End Class
+
+End Namespace

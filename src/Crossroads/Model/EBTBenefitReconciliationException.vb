@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTBenefitReconciliationException
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTCardIssuanceFilter
+End Class
+
+End Namespace

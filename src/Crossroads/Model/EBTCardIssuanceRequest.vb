@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTCardIssuanceRequest
+End Class
+
+End Namespace

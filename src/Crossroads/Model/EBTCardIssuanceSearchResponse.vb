@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTCardIssuanceSearchResponse
+End Class
+
+End Namespace

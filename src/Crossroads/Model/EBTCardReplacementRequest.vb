@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTCardReplacementRequest
+End Class
+
+End Namespace

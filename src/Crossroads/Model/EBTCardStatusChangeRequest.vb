@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTCardStatusChangeRequest
+End Class
+
+End Namespace

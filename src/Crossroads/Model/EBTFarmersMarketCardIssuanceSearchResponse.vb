@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTFarmersMarketCardIssuanceSearchResponse
+End Class
+
+End Namespace

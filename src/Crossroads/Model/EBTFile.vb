@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTFile
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionDiscrepancySearchObject
+End Class
+
+End Namespace

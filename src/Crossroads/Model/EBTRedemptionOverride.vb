@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionOverride
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionOverridePayment
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionOverrideSearchCriteria
+End Class
+
+End Namespace

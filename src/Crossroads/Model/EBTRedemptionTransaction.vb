@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionTransaction
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRedemptionTransactionDetail
+End Class
+
+End Namespace

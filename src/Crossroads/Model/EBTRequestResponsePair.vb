@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTRequestResponsePair(Of T)
+End Class
+
+End Namespace

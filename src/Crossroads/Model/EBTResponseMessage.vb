@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTResponseMessage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTSecurityAuthorization
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTTransactionByVendorSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUnlockPINRequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateCardStatusRequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateCertificationEBARequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateCertificationResponse
+End Class
+
+End Namespace

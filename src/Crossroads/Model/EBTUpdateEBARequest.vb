@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateEBARequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateInactiveEBARequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateReactivateEBARequest
+End Class
+
+End Namespace

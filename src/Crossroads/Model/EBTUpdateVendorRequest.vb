@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTUpdateVendorRequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTVoid
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTVoidDetail
+End Class
+
+End Namespace

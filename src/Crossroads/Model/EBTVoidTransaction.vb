@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EBTVoidTransaction
+End Class
+
+End Namespace

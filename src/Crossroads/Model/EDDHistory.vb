@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EDDHistory
+End Class
+
+End Namespace

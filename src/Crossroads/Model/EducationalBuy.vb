@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EducationalBuy
+End Class
+
+End Namespace

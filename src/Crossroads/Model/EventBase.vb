@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class EventBase
+End Class
+
+End Namespace

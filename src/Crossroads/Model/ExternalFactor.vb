@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ExternalFactor
+End Class
+
+End Namespace

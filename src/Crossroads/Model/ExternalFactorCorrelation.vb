@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ExternalFactorCorrelation
+End Class
+
+End Namespace

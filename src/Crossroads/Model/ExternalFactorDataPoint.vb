@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ExternalFactorDataPoint
+End Class
+
+End Namespace

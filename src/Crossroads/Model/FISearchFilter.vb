@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FISearchFilter
+End Class
+
+End Namespace

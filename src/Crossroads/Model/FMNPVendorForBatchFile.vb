@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FMNPVendorForBatchFile
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FNS798Report
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Family
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilyAssessmentContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilyFormulaAmountSummary
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilyHeaderDetails
+End Class
+
+End Namespace

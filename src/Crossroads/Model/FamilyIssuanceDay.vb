@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilyIssuanceDay
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilyProxyActivation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FamilySearch_Result
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarket
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketBankTransfer
+End Class
+
+End Namespace

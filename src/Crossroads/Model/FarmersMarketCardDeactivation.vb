@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketCardDeactivation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketCardIssuance
+End Class
+
+End Namespace

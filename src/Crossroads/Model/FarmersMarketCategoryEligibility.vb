@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketCategoryEligibility
+End Class
+
+End Namespace

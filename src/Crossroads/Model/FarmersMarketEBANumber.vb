@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketEBANumber
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketEBTRedemptionTransaction
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketFIAndParticipation
+End Class
+
+End Namespace

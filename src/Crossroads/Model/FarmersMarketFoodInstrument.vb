@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketFoodInstrument
+End Class
+
+End Namespace

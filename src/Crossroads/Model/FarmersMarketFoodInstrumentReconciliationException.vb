@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketFoodInstrumentReconciliationException
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketFoodInstrumentRejection
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketFoodInstrumentVoid
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketIssuanceReturnObject
+End Class
+
+End Namespace

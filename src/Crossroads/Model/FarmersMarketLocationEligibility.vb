@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketLocationEligibility
+End Class
+
+End Namespace

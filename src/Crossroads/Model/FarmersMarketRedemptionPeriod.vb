@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketRedemptionPeriod
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketSearch_Result
+End Class
+
+End Namespace

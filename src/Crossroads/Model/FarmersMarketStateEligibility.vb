@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketStateEligibility
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FarmersMarketVendorWICIdHistory
+End Class
+
+End Namespace

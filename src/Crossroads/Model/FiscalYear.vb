@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FiscalYear
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Food
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodAlternatingQuantity
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodAnalysisSummaryItem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodBasket
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodBasketAnalyses
+End Class
+
+End Namespace

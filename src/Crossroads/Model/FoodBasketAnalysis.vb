@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodBasketAnalysis
+End Class
+
+End Namespace

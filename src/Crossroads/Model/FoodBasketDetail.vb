@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodBasketDetail
+End Class
+
+End Namespace

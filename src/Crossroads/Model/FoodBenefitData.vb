@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodBenefitData
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodCategory
+End Class
+
+End Namespace

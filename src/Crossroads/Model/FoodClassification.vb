@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodClassification
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodCostReport
+End Class
+
+End Namespace

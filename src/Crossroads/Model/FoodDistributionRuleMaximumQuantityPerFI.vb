@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodDistributionRuleMaximumQuantityPerFI
+End Class
+
+End Namespace

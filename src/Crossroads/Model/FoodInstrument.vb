@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrument
+End Class
+
+End Namespace

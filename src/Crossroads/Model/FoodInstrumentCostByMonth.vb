@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentCostByMonth
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentForcePay
+End Class
+
+End Namespace

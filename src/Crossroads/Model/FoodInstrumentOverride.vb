@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentOverride
+End Class
+
+End Namespace

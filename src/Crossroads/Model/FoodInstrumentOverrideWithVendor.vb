@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentOverrideWithVendor
+End Class
+
+End Namespace

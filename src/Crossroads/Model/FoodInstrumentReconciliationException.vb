@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentReconciliationException
+End Class
+
+End Namespace

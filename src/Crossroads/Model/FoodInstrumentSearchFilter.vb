@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentSearchFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentSearchHelperClass
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentTypeDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodInstrumentTypeEnum
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodIssuanceAggregation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodIssuanceParameter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodIssuanceReturnObject
+End Class
+
+End Namespace

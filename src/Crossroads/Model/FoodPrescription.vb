@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodPrescription
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodPrescriptionAggregation
+End Class
+
+End Namespace

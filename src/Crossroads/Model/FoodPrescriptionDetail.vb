@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodPrescriptionDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodPrescriptionSaveResultObject
+End Class
+
+End Namespace

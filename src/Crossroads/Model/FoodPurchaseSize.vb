@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodPurchaseSize
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodSubcategory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodSubcategoryAuthorization
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodSubcategoryPricingTier
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FoodSubcategoryProduct
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponent
+End Class
+
+End Namespace

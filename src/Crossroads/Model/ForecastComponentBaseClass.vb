@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentBaseClass
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentExternalFactor
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentFoodBasket
+End Class
+
+End Namespace

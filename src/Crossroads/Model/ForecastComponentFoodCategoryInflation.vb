@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentFoodCategoryInflation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentFoodCostInflation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentFoodPrescription
+End Class
+
+End Namespace

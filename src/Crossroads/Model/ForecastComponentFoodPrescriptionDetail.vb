@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentFoodPrescriptionDetail
+End Class
+
+End Namespace

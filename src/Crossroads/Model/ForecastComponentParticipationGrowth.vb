@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentParticipationGrowth
+End Class
+
+End Namespace

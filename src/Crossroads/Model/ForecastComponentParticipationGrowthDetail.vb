@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentParticipationGrowthDetail
+End Class
+
+End Namespace

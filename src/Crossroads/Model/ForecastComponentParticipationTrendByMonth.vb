@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentParticipationTrendByMonth
+End Class
+
+End Namespace

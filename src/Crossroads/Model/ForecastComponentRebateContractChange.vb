@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentRebateContractChange
+End Class
+
+End Namespace

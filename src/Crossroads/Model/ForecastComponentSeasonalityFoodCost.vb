@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastComponentSeasonalityFoodCost
+End Class
+
+End Namespace

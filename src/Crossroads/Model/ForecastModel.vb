@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastModel
+End Class
+
+End Namespace

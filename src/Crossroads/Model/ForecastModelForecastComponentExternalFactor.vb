@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ForecastModelForecastComponentExternalFactor
+End Class
+
+End Namespace

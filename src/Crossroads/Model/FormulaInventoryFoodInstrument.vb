@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaInventoryFoodInstrument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaIssued
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaOrder
+End Class
+
+End Namespace

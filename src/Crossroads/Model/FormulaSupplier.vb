@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaSupplier
+End Class
+
+End Namespace

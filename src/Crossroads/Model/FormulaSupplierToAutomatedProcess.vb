@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaSupplierToAutomatedProcess
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FormulaSupplierToFtpConfig
+End Class
+
+End Namespace

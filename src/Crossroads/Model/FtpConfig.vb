@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FtpConfig
+End Class
+
+End Namespace

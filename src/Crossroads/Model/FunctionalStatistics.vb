@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FunctionalStatistics
+End Class
+
+End Namespace

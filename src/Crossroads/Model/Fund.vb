@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Fund
+End Class
+
+End Namespace

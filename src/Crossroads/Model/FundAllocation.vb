@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundAllocation
+End Class
+
+End Namespace

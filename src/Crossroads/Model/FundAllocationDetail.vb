@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundAllocationDetail
+End Class
+
+End Namespace

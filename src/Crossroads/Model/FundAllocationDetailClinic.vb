@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundAllocationDetailClinic
+End Class
+
+End Namespace

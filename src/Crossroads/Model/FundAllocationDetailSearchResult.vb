@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundAllocationDetailSearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundBudget
+End Class
+
+End Namespace

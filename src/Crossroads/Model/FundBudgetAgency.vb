@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundBudgetAgency
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundBudgetAgencyDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundConversion
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundConversionToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundYearEndClose
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class FundingByDate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GenericStaffRole
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GeographicArea
+End Class
+
+End Namespace

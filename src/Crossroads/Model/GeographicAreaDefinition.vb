@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GeographicAreaDefinition
+End Class
+
+End Namespace

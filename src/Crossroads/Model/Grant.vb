@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Grant
+End Class
+
+End Namespace

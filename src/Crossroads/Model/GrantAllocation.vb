@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GrantAllocation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GrantAwardDocument
+End Class
+
+End Namespace

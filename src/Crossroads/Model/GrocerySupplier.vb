@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class GrocerySupplier
+End Class
+
+End Namespace

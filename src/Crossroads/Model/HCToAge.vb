@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class HCToAge
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class HL7Lookup
+End Class
+
+End Namespace

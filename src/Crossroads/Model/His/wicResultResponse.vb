@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.His
+
+Public Class wicResultResponse
+End Class
+
+End Namespace

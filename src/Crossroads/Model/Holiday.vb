@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Holiday
+End Class
+
+End Namespace

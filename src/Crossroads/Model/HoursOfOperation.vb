@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class HoursOfOperation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ImmunizationContact
+End Class
+
+End Namespace

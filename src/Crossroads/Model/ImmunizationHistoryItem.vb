@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ImmunizationHistoryItem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ImmunizationMessage
+End Class
+
+End Namespace

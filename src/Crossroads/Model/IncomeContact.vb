@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IncomeContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IncomeDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IncomeEligibilityAmount
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IncomeHistoryItem
+End Class
+
+End Namespace

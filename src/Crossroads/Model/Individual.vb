@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Individual
+End Class
+
+End Namespace

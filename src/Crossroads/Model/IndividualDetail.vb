@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualDetail
+End Class
+
+End Namespace

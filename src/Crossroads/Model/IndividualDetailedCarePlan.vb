@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualDetailedCarePlan
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualDuplicateSearchResult
+End Class
+
+End Namespace

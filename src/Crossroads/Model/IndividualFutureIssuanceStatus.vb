@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualFutureIssuanceStatus
+End Class
+
+End Namespace

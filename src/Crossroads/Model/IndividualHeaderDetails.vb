@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualHeaderDetails
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualScannedDocument
+End Class
+
+End Namespace

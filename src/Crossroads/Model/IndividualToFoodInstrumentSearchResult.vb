@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class IndividualToFoodInstrumentSearchResult
+End Class
+
+End Namespace

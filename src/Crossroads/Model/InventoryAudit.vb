@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAudit
+End Class
+
+End Namespace

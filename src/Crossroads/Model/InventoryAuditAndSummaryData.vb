@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditAndSummaryData
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditDetail
+End Class
+
+End Namespace

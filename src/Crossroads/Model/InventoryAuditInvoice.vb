@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditInvoice
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditRedemptionFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditRedemptionRow
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryAuditToScannedDocument
+End Class
+
+End Namespace

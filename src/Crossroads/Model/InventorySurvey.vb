@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventorySurvey
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventorySurveyDetail
+End Class
+
+End Namespace

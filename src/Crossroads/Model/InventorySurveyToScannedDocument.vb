@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventorySurveyToScannedDocument
+End Class
+
+End Namespace

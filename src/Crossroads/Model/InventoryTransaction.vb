@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransaction
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransactionAndDetail
+End Class
+
+End Namespace

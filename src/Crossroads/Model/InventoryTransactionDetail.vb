@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransactionDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransactionSet
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransferRequest
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransferRequestResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InventoryTransferRequestToScannedDocument
+End Class
+
+End Namespace

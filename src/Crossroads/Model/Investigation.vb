@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Investigation
+End Class
+
+End Namespace

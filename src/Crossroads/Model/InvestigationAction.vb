@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InvestigationAction
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InvestigationPerson
+End Class
+
+End Namespace

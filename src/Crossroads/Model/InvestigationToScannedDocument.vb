@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class InvestigationToScannedDocument
+End Class
+
+End Namespace

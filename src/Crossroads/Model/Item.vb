@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Item
+End Class
+
+End Namespace

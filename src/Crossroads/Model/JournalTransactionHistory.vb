@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class JournalTransactionHistory
+End Class
+
+End Namespace

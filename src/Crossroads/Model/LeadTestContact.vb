@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LeadTestContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Length
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LengthToAge
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LetterOfCredit
+End Class
+
+End Namespace

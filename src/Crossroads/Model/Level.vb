@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Level
+End Class
+
+End Namespace

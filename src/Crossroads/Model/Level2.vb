@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Level2
+End Class
+
+End Namespace

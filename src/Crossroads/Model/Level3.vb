@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Level3
+End Class
+
+End Namespace

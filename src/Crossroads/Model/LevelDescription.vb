@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LevelDescription
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LevelEnum
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LevelInfo
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LevelInfoLevels
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgency
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyContactPerson
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyContactPersonToPhone
+End Class
+
+End Namespace

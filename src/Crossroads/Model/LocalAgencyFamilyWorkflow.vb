@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyFamilyWorkflow
+End Class
+
+End Namespace

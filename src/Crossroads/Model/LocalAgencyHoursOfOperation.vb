@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyHoursOfOperation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyMonitoring
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocalAgencyMonitoringSWOT
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LocationContext
+End Class
+
+End Namespace

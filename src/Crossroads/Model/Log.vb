@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Log
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LogSearchResult
+End Class
+
+End Namespace

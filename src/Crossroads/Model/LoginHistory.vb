@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class LoginHistory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class AccountingPreTransactionCategory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class AltitudeBloodWorkAdjustment
+End Class
+
+End Namespace

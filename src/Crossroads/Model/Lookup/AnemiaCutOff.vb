@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class AnemiaCutOff
+End Class
+
+End Namespace

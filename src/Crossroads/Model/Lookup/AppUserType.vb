@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class AppUserType
+End Class
+
+End Namespace

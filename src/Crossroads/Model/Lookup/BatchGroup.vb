@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class BatchGroup
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class CommunicationPreference
+End Class
+
+End Namespace

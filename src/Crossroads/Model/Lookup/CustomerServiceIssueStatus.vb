@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class CustomerServiceIssueStatus
+End Class
+
+End Namespace

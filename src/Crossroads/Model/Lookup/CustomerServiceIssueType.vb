@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class CustomerServiceIssueType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class DietaryAgeCategory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FICreationStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FIVoidReason
+End Class
+
+End Namespace

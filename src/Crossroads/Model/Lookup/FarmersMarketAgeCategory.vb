@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FarmersMarketAgeCategory
+End Class
+
+End Namespace

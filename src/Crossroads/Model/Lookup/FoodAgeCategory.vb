@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FoodAgeCategory
+End Class
+
+End Namespace

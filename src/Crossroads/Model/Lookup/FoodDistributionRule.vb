@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FoodDistributionRule
+End Class
+
+End Namespace

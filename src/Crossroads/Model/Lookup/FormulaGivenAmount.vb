@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class FormulaGivenAmount
+End Class
+
+End Namespace

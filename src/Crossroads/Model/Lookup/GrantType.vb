@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class GrantType
+End Class
+
+End Namespace

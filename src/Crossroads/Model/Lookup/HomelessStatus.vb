@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class HomelessStatus
+End Class
+
+End Namespace

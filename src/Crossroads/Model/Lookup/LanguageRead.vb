@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class LanguageRead
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class LanguageSpoken
+End Class
+
+End Namespace

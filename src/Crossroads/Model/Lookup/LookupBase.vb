@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class LookupBase
+End Class
+
+End Namespace

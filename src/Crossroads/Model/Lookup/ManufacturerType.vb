@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class ManufacturerType
+End Class
+
+End Namespace

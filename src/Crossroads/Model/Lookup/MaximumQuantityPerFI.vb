@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class MaximumQuantityPerFI
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class MedicalReason
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class MigrantStatus
+End Class
+
+End Namespace

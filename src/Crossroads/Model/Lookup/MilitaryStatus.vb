@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class MilitaryStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class MonitoringVisitObservation
+End Class
+
+End Namespace

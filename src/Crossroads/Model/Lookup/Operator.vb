@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class [Operator]
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class OutreachIndividualCommunicationPreference
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class OutreachOrganizationSiteType
+End Class
+
+End Namespace

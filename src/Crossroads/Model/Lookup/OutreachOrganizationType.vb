@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class OutreachOrganizationType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class PackageType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class PreferredMethodOfContact
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class PrintLabelType
+End Class
+
+End Namespace

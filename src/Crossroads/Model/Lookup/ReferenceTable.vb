@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class ReferenceTable
+End Class
+
+End Namespace

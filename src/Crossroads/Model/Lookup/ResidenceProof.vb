@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class ResidenceProof
+End Class
+
+End Namespace

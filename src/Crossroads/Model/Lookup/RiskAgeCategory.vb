@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class RiskAgeCategory
+End Class
+
+End Namespace

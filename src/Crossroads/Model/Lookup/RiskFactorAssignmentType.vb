@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class RiskFactorAssignmentType
+End Class
+
+End Namespace

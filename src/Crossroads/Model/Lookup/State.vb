@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class State
+End Class
+
+End Namespace

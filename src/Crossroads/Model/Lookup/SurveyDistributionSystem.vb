@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class SurveyDistributionSystem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class TipReportColumn
+End Class
+
+End Namespace

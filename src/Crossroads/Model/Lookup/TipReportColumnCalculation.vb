@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class TipReportColumnCalculation
+End Class
+
+End Namespace

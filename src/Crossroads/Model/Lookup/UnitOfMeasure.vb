@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class UnitOfMeasure
+End Class
+
+End Namespace

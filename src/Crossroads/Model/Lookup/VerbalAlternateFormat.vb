@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class VerbalAlternateFormat
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class VoterRegistration
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class WICCategory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class WICTaskPriorityLevel
+End Class
+
+End Namespace

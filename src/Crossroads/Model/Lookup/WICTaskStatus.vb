@@ -1,0 +1,6 @@
+Namespace Crossroads.Model.Lookup
+
+Public Class WICTaskStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MCHProductInventory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MIStoEBTBatchFile
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ManageVendorFormStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MandatoryTrainingVendor
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ManualFoodInstrumentType
+End Class
+
+End Namespace

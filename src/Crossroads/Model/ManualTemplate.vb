@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ManualTemplate
+End Class
+
+End Namespace

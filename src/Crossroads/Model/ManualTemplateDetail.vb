@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ManualTemplateDetail
+End Class
+
+End Namespace

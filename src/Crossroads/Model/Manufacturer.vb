@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Manufacturer
+End Class
+
+End Namespace

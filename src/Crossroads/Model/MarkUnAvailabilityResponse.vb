@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MarkUnAvailabilityResponse
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MassPeerGroupEvalFilter
+End Class
+
+End Namespace

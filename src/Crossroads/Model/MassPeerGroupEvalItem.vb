@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MassPeerGroupEvalItem
+End Class
+
+End Namespace

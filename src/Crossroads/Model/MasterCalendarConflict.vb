@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MasterCalendarConflict
+End Class
+
+End Namespace

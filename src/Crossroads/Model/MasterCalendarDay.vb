@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MasterCalendarDay
+End Class
+
+End Namespace

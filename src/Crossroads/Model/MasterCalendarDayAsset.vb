@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MasterCalendarDayAsset
+End Class
+
+End Namespace

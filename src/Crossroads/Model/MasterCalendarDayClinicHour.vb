@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MasterCalendarDayClinicHour
+End Class
+
+End Namespace

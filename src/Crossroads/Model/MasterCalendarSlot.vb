@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MasterCalendarSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicaidBillingDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicaidBillingDetailFilter
+End Class
+
+End Namespace

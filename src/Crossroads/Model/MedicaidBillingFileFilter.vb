@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicaidBillingFileFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicaidVerification
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicalDocumentationDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicalDocumentationPhysician
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MedicalDocumentationScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MergeCndsPersonResponse
+End Class
+
+End Namespace

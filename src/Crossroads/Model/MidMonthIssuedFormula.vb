@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MidMonthIssuedFormula
+End Class
+
+End Namespace

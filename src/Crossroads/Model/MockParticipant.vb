@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MockParticipant
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ModelBase
+End Class
+
+End Namespace

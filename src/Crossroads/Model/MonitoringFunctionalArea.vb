@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonitoringFunctionalArea
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonitoringVisit
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonitoringVisitObservation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonitoringVisitToScannedDocument
+End Class
+
+End Namespace

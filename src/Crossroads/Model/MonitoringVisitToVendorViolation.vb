@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonitoringVisitToVendorViolation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonthEndClose
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonthEndCloseClinic
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class MonthlyTotalWICCategory
+End Class
+
+End Namespace

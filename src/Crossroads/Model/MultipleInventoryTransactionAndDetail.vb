@@ -1,0 +1,7 @@
+Namespace Crossroads.Model
+
+Public Class MultipleInventoryTransactionAndDetail
+    Inherits List(Of InventoryTransactionAndDetail)
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTECycle
+End Class
+
+End Namespace

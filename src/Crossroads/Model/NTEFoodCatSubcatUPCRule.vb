@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEFoodCatSubcatUPCRule
+End Class
+
+End Namespace

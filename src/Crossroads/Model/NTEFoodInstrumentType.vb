@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEFoodInstrumentType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEPrices
+End Class
+
+End Namespace

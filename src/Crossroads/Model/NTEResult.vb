@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTERule
+End Class
+
+End Namespace

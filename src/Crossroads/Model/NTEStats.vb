@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEStats
+End Class
+
+End Namespace

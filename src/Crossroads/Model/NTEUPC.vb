@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NTEUPC
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavDashboardGroup
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavDashboardItem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavPage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavPageToctWICCategory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavPagesByAppointmentType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NavPagesByClinicRoom
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NewApplicant
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NewApplicantResponse
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class News
+End Class
+
+End Namespace

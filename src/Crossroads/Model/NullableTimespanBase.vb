@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NullableTimespanBase
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NullableTimespanModelBase
+End Class
+
+End Namespace

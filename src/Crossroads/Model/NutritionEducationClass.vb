@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationClass
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationClassAttendee
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationClassSearchCriteria
+End Class
+
+End Namespace

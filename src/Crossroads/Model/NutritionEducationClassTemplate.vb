@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationClassTemplate
+End Class
+
+End Namespace

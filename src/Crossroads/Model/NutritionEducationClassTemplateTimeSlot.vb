@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationClassTemplateTimeSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationContactDetail
+End Class
+
+End Namespace

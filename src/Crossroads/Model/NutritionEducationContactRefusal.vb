@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationContactRefusal
+End Class
+
+End Namespace

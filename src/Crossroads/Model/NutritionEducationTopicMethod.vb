@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionEducationTopicMethod
+End Class
+
+End Namespace

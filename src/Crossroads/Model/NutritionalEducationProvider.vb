@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class NutritionalEducationProvider
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ObligationEbtRedemptionPercentage
+End Class
+
+End Namespace

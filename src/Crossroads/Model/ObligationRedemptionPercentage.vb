@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ObligationRedemptionPercentage
+End Class
+
+End Namespace

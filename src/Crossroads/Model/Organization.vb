@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Organization
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OtherStateParticipant
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachCampaign
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachCampaignActivity
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachCampaignSearchCriteria
+End Class
+
+End Namespace

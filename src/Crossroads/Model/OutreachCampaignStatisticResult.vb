@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachCampaignStatisticResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganization
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganizationContactPerson
+End Class
+
+End Namespace

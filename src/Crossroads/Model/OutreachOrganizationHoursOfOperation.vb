@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganizationHoursOfOperation
+End Class
+
+End Namespace

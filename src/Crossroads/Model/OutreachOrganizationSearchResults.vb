@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganizationSearchResults
+End Class
+
+End Namespace

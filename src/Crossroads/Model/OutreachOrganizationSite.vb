@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganizationSite
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class OutreachOrganizationToClinic
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ParentGuardianCareTaker
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Participation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ParticipationMonth
+End Class
+
+End Namespace

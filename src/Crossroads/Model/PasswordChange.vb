@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PasswordChange
+End Class
+
+End Namespace

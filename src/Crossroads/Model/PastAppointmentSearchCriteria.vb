@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PastAppointmentSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PastNutritionEducationClassSearchCriteria
+End Class
+
+End Namespace

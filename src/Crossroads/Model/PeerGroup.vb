@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PeerGroup
+End Class
+
+End Namespace

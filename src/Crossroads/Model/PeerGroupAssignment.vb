@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PeerGroupAssignment
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PeerGroupCriteria
+End Class
+
+End Namespace

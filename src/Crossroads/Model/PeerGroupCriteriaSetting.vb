@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PeerGroupCriteriaSetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PendingList
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Person
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PhalconFamilyData
+End Class
+
+End Namespace

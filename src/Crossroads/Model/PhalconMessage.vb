@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PhalconMessage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PhalconNewFamilyDataResponse
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Phone
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PotentialEligible
+End Class
+
+End Namespace

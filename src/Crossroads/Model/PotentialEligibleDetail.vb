@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PotentialEligibleDetail
+End Class
+
+End Namespace

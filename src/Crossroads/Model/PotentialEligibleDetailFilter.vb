@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PotentialEligibleDetailFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Pregnancy
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PregnancyOutcome
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PregnancyScannedDocument
+End Class
+
+End Namespace

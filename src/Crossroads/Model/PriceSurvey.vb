@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurvey
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveySearch
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveySearchResult
+End Class
+
+End Namespace

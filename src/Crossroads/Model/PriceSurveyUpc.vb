@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveyUpc
+End Class
+
+End Namespace

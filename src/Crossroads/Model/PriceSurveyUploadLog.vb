@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveyUploadLog
+End Class
+
+End Namespace

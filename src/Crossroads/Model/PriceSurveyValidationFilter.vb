@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveyValidationFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class PriceSurveyValidationSearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Product
+End Class
+
+End Namespace

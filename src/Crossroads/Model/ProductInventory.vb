@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductInventory
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductInventoryItemSearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductInventorySearchCriteria
+End Class
+
+End Namespace

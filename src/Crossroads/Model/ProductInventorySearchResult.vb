@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductInventorySearchResult
+End Class
+
+End Namespace

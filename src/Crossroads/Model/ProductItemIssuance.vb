@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductItemIssuance
+End Class
+
+End Namespace

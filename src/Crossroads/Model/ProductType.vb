@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProductType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProrationRule
+End Class
+
+End Namespace

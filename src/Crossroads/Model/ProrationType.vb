@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ProrationType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Proxy
+End Class
+
+End Namespace

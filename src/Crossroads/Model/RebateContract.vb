@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateContract
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateContractScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateContractSubcatData
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateInvoice
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateInvoiceAdjustment
+End Class
+
+End Namespace

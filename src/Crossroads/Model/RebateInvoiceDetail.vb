@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateInvoiceDetail
+End Class
+
+End Namespace

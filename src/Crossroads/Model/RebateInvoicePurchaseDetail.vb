@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RebateInvoicePurchaseDetail
+End Class
+
+End Namespace

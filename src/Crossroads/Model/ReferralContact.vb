@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReferralContact
+End Class
+
+End Namespace

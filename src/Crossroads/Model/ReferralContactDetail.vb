@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReferralContactDetail
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalArea
+End Class
+
+End Namespace

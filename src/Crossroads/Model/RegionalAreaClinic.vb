@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalAreaClinic
+End Class
+
+End Namespace

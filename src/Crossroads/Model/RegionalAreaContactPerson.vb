@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalAreaContactPerson
+End Class
+
+End Namespace

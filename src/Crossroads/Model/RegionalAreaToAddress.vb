@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalAreaToAddress
+End Class
+
+End Namespace

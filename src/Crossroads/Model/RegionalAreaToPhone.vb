@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalAreaToPhone
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RegionalAreaTransport
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReminderAlertTask
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReminderAlertTaskCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReportType
+End Class
+
+End Namespace

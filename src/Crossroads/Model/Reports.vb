@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Reports
+End Class
+
+End Namespace

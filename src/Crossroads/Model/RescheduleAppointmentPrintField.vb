@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RescheduleAppointmentPrintField
+End Class
+
+End Namespace

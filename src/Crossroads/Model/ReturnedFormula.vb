@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ReturnedFormula
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskCode
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskContact
+End Class
+
+End Namespace

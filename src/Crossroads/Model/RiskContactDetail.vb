@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskContactDetail
+End Class
+
+End Namespace

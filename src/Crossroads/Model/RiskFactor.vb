@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskFactor
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskFactorDefault
+End Class
+
+End Namespace

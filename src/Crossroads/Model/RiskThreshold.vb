@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class RiskThreshold
+End Class
+
+End Namespace

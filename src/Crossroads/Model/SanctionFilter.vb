@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionToPayment
+End Class
+
+End Namespace

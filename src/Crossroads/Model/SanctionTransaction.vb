@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionTransaction
+End Class
+
+End Namespace

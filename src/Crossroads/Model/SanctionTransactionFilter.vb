@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionTransactionFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SanctionTransactionHistory
+End Class
+
+End Namespace

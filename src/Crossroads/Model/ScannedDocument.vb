@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ScannedDocument
+End Class
+
+End Namespace

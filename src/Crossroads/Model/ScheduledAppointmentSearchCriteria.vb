@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ScheduledAppointmentSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ScheduledStaffEventSearchCriteria
+End Class
+
+End Namespace

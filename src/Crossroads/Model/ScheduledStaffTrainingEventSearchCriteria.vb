@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ScheduledStaffTrainingEventSearchCriteria
+End Class
+
+End Namespace

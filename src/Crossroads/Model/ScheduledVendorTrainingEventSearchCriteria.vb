@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ScheduledVendorTrainingEventSearchCriteria
+End Class
+
+End Namespace

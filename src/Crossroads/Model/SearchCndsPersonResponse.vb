@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SearchCndsPersonResponse
+End Class
+
+End Namespace

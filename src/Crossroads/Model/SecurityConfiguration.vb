@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SecurityConfiguration
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SecurityQuestion
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SelfDeclaredIncomeRange
+End Class
+
+End Namespace

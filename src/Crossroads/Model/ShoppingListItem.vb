@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ShoppingListItem
+End Class
+
+End Namespace

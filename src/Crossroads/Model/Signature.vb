@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Signature
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SocialContact
+End Class
+
+End Namespace

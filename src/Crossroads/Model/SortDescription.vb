@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SortDescription
+End Class
+
+End Namespace

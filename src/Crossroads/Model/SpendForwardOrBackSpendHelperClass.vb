@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SpendForwardOrBackSpendHelperClass
+End Class
+
+End Namespace

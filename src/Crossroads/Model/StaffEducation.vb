@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEducation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEducationToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEvent
+End Class
+
+End Namespace

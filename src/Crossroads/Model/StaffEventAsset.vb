@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventAsset
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventResourceAvailability
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventStaff
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventToRole
+End Class
+
+End Namespace

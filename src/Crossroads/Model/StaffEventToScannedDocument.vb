@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventToVendor
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventToVendorRepresentative
+End Class
+
+End Namespace

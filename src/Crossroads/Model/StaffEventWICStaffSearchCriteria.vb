@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventWICStaffSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffEventWICStaffSearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffReport
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffTrainingHistory
+End Class
+
+End Namespace

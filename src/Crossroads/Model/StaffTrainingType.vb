@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StaffTrainingType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingAllocatedTransaction
+End Class
+
+End Namespace

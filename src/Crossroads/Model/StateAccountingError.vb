@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingError
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingExpenseReport
+End Class
+
+End Namespace

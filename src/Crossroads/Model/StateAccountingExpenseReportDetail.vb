@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingExpenseReportDetail
+End Class
+
+End Namespace

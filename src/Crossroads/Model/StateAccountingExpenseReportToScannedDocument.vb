@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingExpenseReportToScannedDocument
+End Class
+
+End Namespace

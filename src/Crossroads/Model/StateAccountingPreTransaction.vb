@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingPreTransaction
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingTransaction
+End Class
+
+End Namespace

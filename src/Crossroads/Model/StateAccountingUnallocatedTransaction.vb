@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingUnallocatedTransaction
+End Class
+
+End Namespace

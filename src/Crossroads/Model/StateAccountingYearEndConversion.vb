@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAccountingYearEndConversion
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAgency
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAgencyInvoice
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAgencyInvoiceAdjustment
+End Class
+
+End Namespace

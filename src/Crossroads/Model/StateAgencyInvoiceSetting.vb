@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StateAgencyInvoiceSetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class StatureToAge
+End Class
+
+End Namespace

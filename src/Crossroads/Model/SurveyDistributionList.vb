@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class SurveyDistributionList
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TIPReport
+End Class
+
+End Namespace

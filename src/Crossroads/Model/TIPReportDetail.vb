@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TIPReportDetail
+End Class
+
+End Namespace

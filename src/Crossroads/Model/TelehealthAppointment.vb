@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthAppointment
+End Class
+
+End Namespace

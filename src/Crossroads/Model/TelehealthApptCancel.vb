@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthApptCancel
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthApptRequest
+End Class
+
+End Namespace

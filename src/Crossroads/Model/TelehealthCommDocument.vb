@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthCommDocument
+End Class
+
+End Namespace

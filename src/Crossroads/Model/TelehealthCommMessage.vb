@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthCommMessage
+End Class
+
+End Namespace

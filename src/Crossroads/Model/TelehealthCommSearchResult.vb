@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthCommSearchResult
+End Class
+
+End Namespace

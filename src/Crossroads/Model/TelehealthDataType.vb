@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthDataType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthDocumentContent
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthDocumentResult
+End Class
+
+End Namespace

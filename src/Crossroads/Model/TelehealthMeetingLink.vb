@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthMeetingLink
+End Class
+
+End Namespace

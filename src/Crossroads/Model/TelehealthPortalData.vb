@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthPortalData
+End Class
+
+End Namespace

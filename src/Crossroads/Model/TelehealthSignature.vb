@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthSignature
+End Class
+
+End Namespace

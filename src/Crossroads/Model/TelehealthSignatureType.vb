@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthSignatureType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthUser
+End Class
+
+End Namespace

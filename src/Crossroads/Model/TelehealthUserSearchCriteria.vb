@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TelehealthUserSearchCriteria
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TemplateApplied
+End Class
+
+End Namespace

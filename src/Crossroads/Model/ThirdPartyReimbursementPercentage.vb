@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ThirdPartyReimbursementPercentage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TimeSlot
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TimespanBase
+End Class
+
+End Namespace

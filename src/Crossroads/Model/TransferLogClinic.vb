@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TransferLogClinic
+End Class
+
+End Namespace

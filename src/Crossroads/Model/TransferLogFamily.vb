@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TransferLogFamily
+End Class
+
+End Namespace

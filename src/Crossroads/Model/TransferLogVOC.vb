@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TransferLogVOC
+End Class
+
+End Namespace

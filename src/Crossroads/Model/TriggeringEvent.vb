@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class TriggeringEvent
+End Class
+
+End Namespace

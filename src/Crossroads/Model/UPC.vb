@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UPC
+End Class
+
+End Namespace

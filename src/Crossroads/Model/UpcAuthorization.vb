@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpcAuthorization
+End Class
+
+End Namespace

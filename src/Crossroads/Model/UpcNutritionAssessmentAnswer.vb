@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpcNutritionAssessmentAnswer
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpcNutritionAssessmentQuestion
+End Class
+
+End Namespace

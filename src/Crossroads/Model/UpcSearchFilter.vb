@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpcSearchFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpcWholesalePrice
+End Class
+
+End Namespace

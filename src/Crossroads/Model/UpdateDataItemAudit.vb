@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpdateDataItemAudit
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UpdateRecordStatusMessage
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UserAuthenticationResponse
+End Class
+
+End Namespace

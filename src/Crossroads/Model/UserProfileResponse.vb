@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class UserProfileResponse
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Vendor
+End Class
+
+End Namespace

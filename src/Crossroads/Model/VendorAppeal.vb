@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAppeal
+End Class
+
+End Namespace

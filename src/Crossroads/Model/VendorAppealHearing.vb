@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAppealHearing
+End Class
+
+End Namespace

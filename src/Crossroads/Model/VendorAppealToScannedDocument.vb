@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAppealToScannedDocument
+End Class
+
+End Namespace

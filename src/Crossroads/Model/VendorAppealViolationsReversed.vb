@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAppealViolationsReversed
+End Class
+
+End Namespace

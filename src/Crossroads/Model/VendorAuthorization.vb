@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAuthorization
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAuthorizationStep
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorAuthorizationToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorBankInfo
+End Class
+
+End Namespace

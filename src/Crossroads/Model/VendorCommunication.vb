@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorCommunication
+End Class
+
+End Namespace

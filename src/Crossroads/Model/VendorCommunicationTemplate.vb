@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorCommunicationTemplate
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorContactPerson
+End Class
+
+End Namespace

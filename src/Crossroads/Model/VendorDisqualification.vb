@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorDisqualification
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorEBTOperationalActivation
+End Class
+
+End Namespace

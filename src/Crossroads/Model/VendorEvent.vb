@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorEvent
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorForms
+End Class
+
+End Namespace

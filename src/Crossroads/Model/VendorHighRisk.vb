@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorHighRisk
+End Class
+
+End Namespace

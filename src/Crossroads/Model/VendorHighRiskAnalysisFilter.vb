@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorHighRiskAnalysisFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorHighRiskReason
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorInformation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorManageForm
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorManageFormDetail
+End Class
+
+End Namespace

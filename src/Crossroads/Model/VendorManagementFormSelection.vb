@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorManagementFormSelection
+End Class
+
+End Namespace

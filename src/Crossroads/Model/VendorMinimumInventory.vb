@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorMinimumInventory
+End Class
+
+End Namespace

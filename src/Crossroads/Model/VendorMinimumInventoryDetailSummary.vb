@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorMinimumInventoryDetailSummary
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorMonitoringVisitInformation
+End Class
+
+End Namespace

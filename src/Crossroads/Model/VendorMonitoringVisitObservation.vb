@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorMonitoringVisitObservation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorOperation
+End Class
+
+End Namespace

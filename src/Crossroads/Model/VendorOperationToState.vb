@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorOperationToState
+End Class
+
+End Namespace

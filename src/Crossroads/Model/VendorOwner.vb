@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorOwner
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorPDFForms
+End Class
+
+End Namespace

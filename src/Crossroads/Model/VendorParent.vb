@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorParent
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorParentOwner
+End Class
+
+End Namespace

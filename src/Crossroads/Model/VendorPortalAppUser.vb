@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorPortalAppUser
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorPriceSurveyOverpayment
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorPrintableDocsSharedInfo
+End Class
+
+End Namespace

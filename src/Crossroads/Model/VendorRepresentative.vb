@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRepresentative
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRiskAnalysis
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRiskAnalysisFISetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRiskAnalysisFISettingsToFoodInstrumentType
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRiskAnalysisFIType
+End Class
+
+End Namespace

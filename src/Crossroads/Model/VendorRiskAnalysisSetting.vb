@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorRiskAnalysisSetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorSearchFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorSearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorSignature
+End Class
+
+End Namespace

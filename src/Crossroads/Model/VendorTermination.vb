@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTermination
+End Class
+
+End Namespace

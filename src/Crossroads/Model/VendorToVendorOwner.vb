@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorToVendorOwner
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorToVendorRepresentative
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorToVendorRiskAnalysis
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTrainingComplianceSearchResult
+End Class
+
+End Namespace

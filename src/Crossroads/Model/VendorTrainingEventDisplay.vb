@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTrainingEventDisplay
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTrainingEventHistory
+End Class
+
+End Namespace

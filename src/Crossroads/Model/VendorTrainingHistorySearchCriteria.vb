@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTrainingHistorySearchCriteria
+End Class
+
+End Namespace

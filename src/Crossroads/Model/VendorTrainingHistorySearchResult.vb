@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorTrainingHistorySearchResult
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorViolation
+End Class
+
+End Namespace

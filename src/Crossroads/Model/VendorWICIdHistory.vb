@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class VendorWICIdHistory
+End Class
+
+End Namespace

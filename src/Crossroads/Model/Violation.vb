@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Violation
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ViolationPenalty
+End Class
+
+End Namespace

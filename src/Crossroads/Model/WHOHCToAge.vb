@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WHOHCToAge
+End Class
+
+End Namespace

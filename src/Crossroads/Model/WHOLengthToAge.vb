@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WHOLengthToAge
+End Class
+
+End Namespace

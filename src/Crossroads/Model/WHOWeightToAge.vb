@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WHOWeightToAge
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WHOWeightToLength
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WICElementRangeValidation
+End Class
+
+End Namespace

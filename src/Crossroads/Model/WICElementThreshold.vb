@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WICElementThreshold
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WICStaff
+End Class
+
+End Namespace

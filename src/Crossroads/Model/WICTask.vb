@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WICTask
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WICTaskType
+End Class
+
+End Namespace

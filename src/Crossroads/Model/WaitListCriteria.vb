@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WaitListCriteria
+End Class
+
+End Namespace

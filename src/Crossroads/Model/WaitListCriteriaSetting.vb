@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WaitListCriteriaSetting
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Warehouse
+End Class
+
+End Namespace

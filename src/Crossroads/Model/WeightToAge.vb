@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WeightToAge
+End Class
+
+End Namespace

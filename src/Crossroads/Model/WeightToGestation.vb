@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WeightToGestation
+End Class
+
+End Namespace

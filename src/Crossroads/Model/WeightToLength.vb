@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WeightToLength
+End Class
+
+End Namespace

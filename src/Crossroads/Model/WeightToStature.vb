@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WeightToStature
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WicStatus
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class Woman
+End Class
+
+End Namespace

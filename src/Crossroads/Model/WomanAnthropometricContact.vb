@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WomanAnthropometricContact
+End Class
+
+End Namespace

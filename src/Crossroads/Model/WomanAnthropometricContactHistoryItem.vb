@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WomanAnthropometricContactHistoryItem
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WomanHealthSummary
+End Class
+
+End Namespace

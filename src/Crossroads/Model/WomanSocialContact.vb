@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WomanSocialContact
+End Class
+
+End Namespace

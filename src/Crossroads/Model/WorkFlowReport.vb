@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WorkFlowReport
+End Class
+
+End Namespace

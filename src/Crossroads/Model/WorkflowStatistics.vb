@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WorkflowStatistics
+End Class
+
+End Namespace

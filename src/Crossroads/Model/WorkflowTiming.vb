@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class WorkflowTiming
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class YearEndClose
+End Class
+
+End Namespace

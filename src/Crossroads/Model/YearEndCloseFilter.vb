@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class YearEndCloseFilter
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class YearEndConversionToScannedDocument
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ZipCode
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctApptRequestedTimeFrame
+End Class
+
+End Namespace

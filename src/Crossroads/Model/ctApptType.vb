@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctApptType
+End Class
+
+End Namespace

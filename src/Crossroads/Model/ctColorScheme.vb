@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctColorScheme
+End Class
+
+End Namespace

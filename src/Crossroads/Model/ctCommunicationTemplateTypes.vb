@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctCommunicationTemplateTypes
+End Class
+
+End Namespace

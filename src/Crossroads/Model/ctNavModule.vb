@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctNavModule
+End Class
+
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Crossroads.Model
+
+Public Class ctReportCategory
+End Class
+
+End Namespace
