@@ -19,8 +19,11 @@ Public Class StandInServer
     Private ReadOnly m_Output As TextWriter
     Private ReadOnly m_Hosts As New List(Of ServiceHost)
 
-    ''' <summary>Every request item so far, oldest first.</summary>
+    ''' <summary>Every request received so far, oldest first.</summary>
     Public ReadOnly Property Received As New List(Of ReceivedRequest)
+
+    ''' <summary>A reply body for an action, set only by a test's own call; it replaces the empty reply.</summary>
+    Public ReadOnly Property Replies As New Dictionary(Of String, XElement)
 
     ''' <summary>Where uploaded files are kept.</summary>
     Public ReadOnly Property FileFolder As String = Path.Combine(Path.GetTempPath(), "CrossroadsServerFiles")
@@ -70,6 +73,8 @@ Public Class StandInServer
     ''' </summary>
     Private Function Answer(ByVal item As ReceivedRequest, ByVal request As Message, ByVal replyHeaders As List(Of MessageHeader)) As XElement
         Dim ns As XNamespace = item.Body.Name.Namespace
+        Dim given As XElement = Nothing
+        If Replies.TryGetValue(item.Action, given) Then Return given
         Dim file As XNamespace = FILE_NAMESPACE
         Select Case item.Action
             Case FILE_NAMESPACE & "ICrossroadsFileService/Upload"
