@@ -1,6 +1,3 @@
-Imports Crossroads.ProxyService.CertificationDataService
-Imports Crossroads.Common.WebServices.Utility
-Imports Crossroads.Framework.ExtensionMethods
 Imports Crossroads.Model.Lookup
 
 Namespace Crossroads.Model

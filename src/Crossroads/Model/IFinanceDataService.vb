@@ -1,5 +1,3 @@
-Imports Crossroads.Common.WebServices
-
 Namespace Crossroads.Model
 
 ''' <summary>

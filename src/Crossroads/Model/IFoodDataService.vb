@@ -1,12 +1,4 @@
-Imports System.ServiceModel.Channels
-Imports System.Timers
-Imports Crossroads.Model.BackOffice
 Imports Crossroads.Model.Lookup
-Imports Crossroads.Common.WebServices
-Imports Crossroads.Framework
-Imports System.Linq
-Imports Crossroads.Framework.ModelHelpers
-Imports Crossroads.ProxyService.FoodDataService
 
 Namespace Crossroads.Model
 
