@@ -28,6 +28,8 @@ Namespace Crossroads.ProxyService
         ''' client has faulted, so each rebuild repeats the whole setup.
         ''' </summary>
         Private Sub CreateServiceClient()
+            'Release the previous client before replacing it
+            If m_Svc IsNot Nothing Then m_Svc.Abort()
             'Create the service wrapper
             m_Svc = New AppointmentDataService.AppointmentDataServiceClient("WSHttpBinding_IAppointmentDataService")
 
