@@ -27,6 +27,9 @@ Namespace Crossroads.ProxyService
         ''' channel factory's endpoint settings to change once it is open.
         ''' </summary>
         Private Sub CreateServiceClient()
+            If m_Svc IsNot Nothing Then
+                m_Svc.Abort()
+            End If
             ' The name must match a client endpoint in the application configuration. If none
             ' matches, the constructor throws, and so does every caller of this method, including
             ' New.
