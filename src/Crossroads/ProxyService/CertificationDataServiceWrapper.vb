@@ -35,6 +35,7 @@ Public Class CertificationDataServiceWrapper
     ''' read-only after that, so the same changes made later would fail or be ignored.
     ''' </summary>
     Private Sub CreateServiceClient()
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         ' The name must match a client endpoint in the application configuration, or the
         ' constructor throws InvalidOperationException. The binding, the configured address and
         ' any endpoint behaviours all come from that entry.
