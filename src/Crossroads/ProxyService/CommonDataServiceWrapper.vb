@@ -27,6 +27,7 @@ Public Class CommonDataServiceWrapper
     ''' reach the channel. Keep any new endpoint tweaks inside this method, before it returns.
     ''' </summary>
     Private Sub CreateServiceClient()
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         ' The argument names an endpoint element in the client configuration file; it is not an
         ' address. The binding, address and contract all come from that element. If no element has
         ' this name, construction throws InvalidOperationException, both here and on every later
