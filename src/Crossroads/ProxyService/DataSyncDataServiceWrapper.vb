@@ -14,6 +14,7 @@ Public Class DataSyncDataServiceWrapper
     Private m_Svc As DataSyncDataService.DataSyncDataServiceClient
 
     Private Sub CreateServiceClient()
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New DataSyncDataService.DataSyncDataServiceClient("WSHttpBinding_IDataSyncDataService")
         ' When offline, the endpoint is redirected to the offline server's DataSync address.
         ' MaxItemsInObjectGraph is also raised to Integer.MaxValue for each operation.
