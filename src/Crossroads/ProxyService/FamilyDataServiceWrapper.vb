@@ -34,6 +34,7 @@ Public Class FamilyDataServiceWrapper
         ' that name exists, the client constructor throws InvalidOperationException and the
         ' wrapper cannot be built. Renaming the endpoint in configuration requires the same change
         ' here.
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New FamilyDataService.FamilyDataServiceClient("WSHttpBinding_IFamilyDataService")
         ' Offline mode is checked only here. A wrapper therefore moves between online and offline
         ' endpoints only when it is rebuilt, at construction or after a fault, and not when the
