@@ -27,6 +27,7 @@ Public Class FinanceDataServiceWrapper
         ' The string names an endpoint element in the client configuration. If no such element
         ' exists the generated client's constructor throws InvalidOperationException, and because
         ' New calls this method, creating a wrapper fails the same way.
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New FinanceDataService.FinanceDataServiceClient("WSHttpBinding_IFinanceDataService")
         Dim oldCredentials As ServiceModel.Description.ClientCredentials
         If WrapperHelper.IsOffline Then
