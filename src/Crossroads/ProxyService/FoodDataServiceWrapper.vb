@@ -25,7 +25,8 @@ Namespace Crossroads.ProxyService
             ' Only the constructor and the faulted-state checks assign m_Svc, so it is never
             ' Nothing once construction completes. Each call builds a client from the named
             ' endpoint configuration "WSHttpBinding_IFoodDataService", which supplies the binding
-            ' and the default address. The previous client, if any, is simply replaced.
+            ' and the default address. The previous client, if any, is aborted and replaced.
+            If m_Svc IsNot Nothing Then m_Svc.Abort()
             m_Svc = New FoodDataServiceClient("WSHttpBinding_IFoodDataService")
             Dim creds As ClientCredentials
 
