@@ -32,6 +32,9 @@ Namespace Crossroads.ProxyService
             ' The string must name a client endpoint in the application configuration; WCF throws
             ' while constructing the client if no endpoint with that name exists. Each run builds
             ' a fresh client and assigns it to m_Svc in place of the previous one.
+            If m_Svc IsNot Nothing Then
+                m_Svc.Abort()
+            End If
             m_Svc = New InventoryDataService.InventoryDataServiceClient("WSHttpBinding_IInventoryDataService")
 
             If WrapperHelper.IsOffline() Then
