@@ -17,15 +17,15 @@ Public Class LoginDataServiceWrapper
     Private m_Logger As ILogger
 
     Public Sub New()
-        ' The client is created after the chained call because CreateServiceClient logs through
-        ' m_Logger, which that constructor sets.
+        ' The chained constructor sets m_Logger and then creates the client, since
+        ' CreateServiceClient logs through m_Logger.
         Me.New(New LoggerFactory())
-        CreateServiceClient()
     End Sub
 
     Public Sub New(ByVal loggerFactory As ILoggerFactory)
         m_LoggerFactory = loggerFactory
         m_Logger = loggerFactory.Resolve(Me.GetType)
+        CreateServiceClient()
     End Sub
 
     ''' <summary>
@@ -38,6 +38,7 @@ Public Class LoginDataServiceWrapper
         m_Logger.Log(New LogMessage().WithMethodEntryText("Entry()", NameOf(CreateServiceClient)))
 
         ' The endpoint name must match a client endpoint in configuration.
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New LoginDataService.LoginDataServiceClient("WSHttpBinding_ILoginDataService")
 
         If WrapperHelper.IsOffline Then
