@@ -29,6 +29,7 @@ Public Class RedemptionDataServiceWrapper
     Private Sub CreateServiceClient()
         ' The name must match a client endpoint in the application configuration. If no such
         ' endpoint exists, the constructor throws, so this wrapper cannot be built.
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New RedemptionDataService.RedemptionDataServiceClient("WSHttpBinding_IRedemptionDataService")
 
         ' Only the offline case changes the address and the serializer limits. Online, the
