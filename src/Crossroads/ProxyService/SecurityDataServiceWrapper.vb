@@ -35,6 +35,9 @@ Public Class SecurityDataServiceWrapper
         ' The name has to match a client endpoint in the application's WCF configuration. Without
         ' it the ClientBase constructor throws InvalidOperationException and no proxy is created.
         ' For online use the binding, timeouts and quotas all come from that configuration entry.
+        If m_Svc IsNot Nothing Then
+            m_Svc.Abort()
+        End If
         m_Svc = New SecurityDataService.SecurityDataServiceClient("WSHttpBinding_ISecurityDataService")
         'For query with IList we need the following UserCredential and code to fix it.
         Dim clientCredentials As ClientCredentials
