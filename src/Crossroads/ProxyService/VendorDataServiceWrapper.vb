@@ -11,7 +11,7 @@ Partial Public Class VendorDataServiceWrapper
     ''' <summary>
     ''' This is the single proxy that every member calls through. CreateServiceClient assigns a
     ''' fresh instance whenever a member finds the channel Faulted, and the previous instance is
-    ''' simply dropped from this field.
+    ''' aborted before it is dropped from this field.
     ''' </summary>
     Private m_Svc As VendorDataService.VendorDataServiceClient
     Private Sub CreateServiceClient()
@@ -19,6 +19,7 @@ Partial Public Class VendorDataServiceWrapper
         ' constructor throws InvalidOperationException. Every rebuild starts again from
         ' configuration, which is why the offline rewrite and the credential swap below are redone
         ' each time, not once.
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New VendorDataService.VendorDataServiceClient("WSHttpBinding_IVendorDataService")
         ' Reading InnerChannel in any member creates the channel, and that opens the channel
         ' factory. Endpoint changes made after that point are not applied to the open factory. The
