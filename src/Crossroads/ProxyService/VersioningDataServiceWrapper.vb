@@ -20,6 +20,8 @@ Public Class VersioningDataServiceWrapper
     Private Sub CreateServiceClient()
         Dim PreviousCreds As ClientCredentials
 
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
+
         ' The endpoint name must match a client endpoint in configuration.
         m_Svc = New VersioningDataService.VersioningDataServiceClient("WSHttpBinding_IVersioningDataService")
 
