@@ -850,7 +850,7 @@ Namespace InventoryDataService
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(Crossroads.Model.Child))>  _
         Function SaveFarmersMarketCardIssuance(ByVal CardIssuance As Crossroads.Model.FarmersMarketCardIssuance, ByVal FamilyID As Integer) As Crossroads.Model.FarmersMarketCardIssuance
         
-        <System.ServiceModel.OperationContractAttribute(Action:="www.fns.pelrolia.gov/WIC/Crossroads/IInventoryDataService/SaveFosterCardIssuance", ReplyAction:="www.fns.pelrolia.gov/WIC/Crossroads/IInventoryDataService/SaveFarmersMarketFosterCardIssuan"& _ 
+        <System.ServiceModel.OperationContractAttribute(Action:="www.fns.pelrolia.gov/WIC/Crossroads/IInventoryDataService/SaveFarmersMarketFosterCardIssuance", ReplyAction:="www.fns.pelrolia.gov/WIC/Crossroads/IInventoryDataService/SaveFarmersMarketFosterCardIssuan"& _ 
             "ceResponse"),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(Crossroads.Model.Woman)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(Crossroads.Model.Child))>  _
