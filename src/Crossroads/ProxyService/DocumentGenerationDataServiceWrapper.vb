@@ -14,6 +14,7 @@ Public Class DocumentGenerationDataServiceWrapper
     Private m_Svc As DocumentGenerationDataService.DocumentGenerationDataServiceClient
 
     Private Sub CreateServiceClient()
+        If m_Svc IsNot Nothing Then m_Svc.Abort()
         m_Svc = New DocumentGenerationDataService.DocumentGenerationDataServiceClient("WSHttpBinding_IDocumentGenerationDataService")
         ' When offline, the endpoint is redirected to the offline server. The object graph limit
         ' is also lifted to Integer.MaxValue for every operation.
