@@ -65,7 +65,8 @@ Public Class BehaviorTests
     Public Sub AWrapperWhoseChannelHasFaultedBuildsANewClient(ByVal wrapperType As Type, ByVal operation As String, ByVal address As String)
         Dim wrapper As Object = Activator.CreateInstance(wrapperType)
         Dim field As FieldInfo = wrapperType.GetField("m_Svc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim faulted As ICommunicationObject = DirectCast(field.GetValue(wrapper), Object).InnerChannel
+        Dim previous As ICommunicationObject = DirectCast(field.GetValue(wrapper), ICommunicationObject)
+        Dim faulted As ICommunicationObject = DirectCast(previous, Object).InnerChannel
         Fault(faulted)
         Assert.Equal(CommunicationState.Faulted, faulted.State)
 
@@ -73,6 +74,7 @@ Public Class BehaviorTests
         method.Invoke(wrapper, method.GetParameters().Select(Function(p) If(p.ParameterType.IsValueType, Activator.CreateInstance(p.ParameterType), Nothing)).ToArray())
 
         Assert.NotSame(faulted, DirectCast(field.GetValue(wrapper), Object).InnerChannel)
+        Assert.Equal(CommunicationState.Closed, previous.State)
         Dim request = Server.Received.Single()
         Assert.EndsWith("/" & operation, request.Action)
         Assert.Equal("http://localhost:8731/Crossroads/" & address, request.Address)

@@ -51,6 +51,13 @@ Public Class DataServiceTests
     End Sub
 
     <Fact>
+    Public Sub LoginBuiltWithALoggerFactoryHasAClient()
+        Const Action As String = "www.agency.example/WIC/Crossroads/ILoginDataService/GetUserByUserName"
+        Assert.Null(New LoginDataServiceWrapper(New LoggerFactory()).GetUserByUserName("nurse.jones"))
+        Assert.Equal("nurse.jones", Args(OnlyRequest("LoginDataService.svc", Action))("UserName"))
+    End Sub
+
+    <Fact>
     Public Sub SecurityVerifiesAUserName()
         Const Action As String = PELROLIA & "ISecurityDataService/VerifyUserByUserName"
         Reply(Action, New XElement("VerifyUserByUserNameResult", True))
@@ -164,6 +171,13 @@ Public Class DataServiceTests
         Reply(Action, New XElement("IsProductNameAvailableResult", True))
         Assert.True(New InventoryDataServiceWrapper().IsProductNameAvailable("Breast pump"))
         Assert.Equal("Breast pump", Args(OnlyRequest("InventoryDataService.svc", Action))("TypeName"))
+    End Sub
+
+    <Fact>
+    Public Sub InventorySavesAFarmersMarketFosterCardIssuanceUnderItsOwnAction()
+        Const Action As String = PELROLIA & "IInventoryDataService/SaveFarmersMarketFosterCardIssuance"
+        Assert.Null(New InventoryDataServiceWrapper().SaveFarmersMarketFosterCardIssuance(New FarmersMarketCardIssuance(), 3))
+        Assert.Equal("3", Args(OnlyRequest("InventoryDataService.svc", Action))("IndividualID"))
     End Sub
 
     <Fact>
