@@ -229,7 +229,7 @@ Partial Public Class FoodDataServiceWrapper
         Return m_Svc.AddOrUpdateFoodDistributionRuleMaximumQuantityPerFI(DistributionRule)
     End Function
 
-#Region "#24785: As a CPA, I want to be able to match a new cross-clinic paper FI to its previous clinic in the event that the family is using it at my clinic so that I do not issue previously issued benefits"
+#Region "As a CPA, I want to be able to match a new cross-clinic paper FI to its previous clinic in the event that the family is using it at my clinic so that I do not issue previously issued benefits"
 
     ''' <summary>
     ''' The whole parameter object is forwarded. Any matching of manual food instruments happens in

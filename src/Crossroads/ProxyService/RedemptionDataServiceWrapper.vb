@@ -97,7 +97,7 @@ Public Class RedemptionDataServiceWrapper
         If m_Svc.InnerChannel.State = CommunicationState.Faulted Then CreateServiceClient()
         Return m_Svc.UploadRedemptionFile
     End Function
-    'PBI#65034 - Process redemption extract
+    'Process redemption extract
     Public Function UploadRedemptionFileforAlabama() As Boolean Implements IRedemptionDataService.UploadRedemptionFileforAlabama
         If m_Svc.InnerChannel.State = CommunicationState.Faulted Then CreateServiceClient()
         Return m_Svc.UploadRedemptionFileforAlabama
@@ -132,7 +132,7 @@ Public Class RedemptionDataServiceWrapper
         If m_Svc.InnerChannel.State = CommunicationState.Faulted Then CreateServiceClient()
         Return m_Svc.ProcessVendorFile
     End Function
-    'PBI#65034 - Process redemption extract
+    'Process redemption extract
     Public Function ProcessVendorFileforAlabama() As Boolean Implements IRedemptionDataService.ProcessVendorFileforAlabama
         If m_Svc.InnerChannel.State = CommunicationState.Faulted Then CreateServiceClient()
         Return m_Svc.ProcessVendorFileforAlabama
@@ -297,7 +297,7 @@ Public Class RedemptionDataServiceWrapper
         Return m_Svc.AddorUpdateFoodInstrumentReconciliationException(fiReconciliationException)
     End Function
 
-    'PBI#65034 - Process redemption extract
+    'Process redemption extract
 
     ' Add ProcessPriceFileforAlabama() function
     Public Function ProcessPriceFileforAlabama() As Boolean Implements IRedemptionDataService.ProcessPriceFileforAlabama
