@@ -113,8 +113,7 @@ Namespace Crossroads.ProxyService
             If (m_Svc.InnerChannel.State = CommunicationState.Faulted) Then
                 CreateServiceClient()
             End If
-            Dim value As NutritionEducationContact = m_Svc.GetNutritionEducationContact(ID)
-            Return value
+            Return m_Svc.GetNutritionEducationContact(ID)
         End Function
 
         Public Function GetNutritionEducationContacts(IndividualId As Integer) As IList(Of NutritionEducationContact) Implements ICarePlanDataService.GetNutritionEducationContacts
@@ -250,8 +249,7 @@ Namespace Crossroads.ProxyService
             If (m_Svc.InnerChannel.State = CommunicationState.Faulted) Then
                 CreateServiceClient()
             End If
-            Dim value As NutritionalEducationProvider = m_Svc.GetNutritionalEducationProviderByID(NutritionalEducationProviderID)
-            Return value
+            Return m_Svc.GetNutritionalEducationProviderByID(NutritionalEducationProviderID)
         End Function
 
         ''' <summary>

@@ -326,8 +326,7 @@ Namespace Crossroads.ProxyService
             If m_Svc.InnerChannel.State = CommunicationState.Faulted Then
                 CreateServiceClient()
             End If
-            Dim res = m_Svc.GetSubcatAuthorizations(FoodCategoryID)
-            Return res
+            Return m_Svc.GetSubcatAuthorizations(FoodCategoryID)
         End Function
         Function GetSubcatAuthorizationsLatestUpdate(ByVal FoodCategoryID As Integer) As System.DateTime Implements IFoodDataService.GetSubcatAuthorizationsLatestUpdate
             If m_Svc.InnerChannel.State = CommunicationState.Faulted Then

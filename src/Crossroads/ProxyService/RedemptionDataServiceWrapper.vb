@@ -43,7 +43,7 @@ Public Class RedemptionDataServiceWrapper
             For Each ops As OperationDescription In m_Svc.Endpoint.Contract.Operations
                 ' Operations that have no DataContractSerializer behavior are skipped and keep
                 ' their serializer settings.
-                Dim operationBehavior = CType(ops.Behaviors.Find(Of DataContractSerializerOperationBehavior), DataContractSerializerOperationBehavior)
+                Dim operationBehavior = ops.Behaviors.Find(Of DataContractSerializerOperationBehavior)
                 ' Lifts the object-graph item limit from the .NET Framework default of 65,536.
                 ' Above that limit, large offline responses fail to serialize or deserialize.
                 If (Not operationBehavior Is Nothing) Then operationBehavior.MaxItemsInObjectGraph = Integer.MaxValue

@@ -67,7 +67,7 @@ Public Class SecurityDataServiceWrapper
         ' An endpoint's Behaviors collection is a KeyedByTypeCollection, which holds at most one
         ' behavior of each type. The ClientCredentials created from configuration therefore has to
         ' be found and taken out before the base class's credentials can go in.
-        clientCredentials = CType(m_Svc.ChannelFactory.Endpoint.Behaviors.Find(Of ClientCredentials)(), ClientCredentials)
+        clientCredentials = m_Svc.ChannelFactory.Endpoint.Behaviors.Find(Of ClientCredentials)()
         ' Remove has to come before the Add below. If the order is swapped, or this line is
         ' dropped, the collection already holds a ClientCredentials and the Add throws because of
         ' the duplicate type key.
