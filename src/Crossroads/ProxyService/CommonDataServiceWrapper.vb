@@ -42,13 +42,13 @@ Public Class CommonDataServiceWrapper
             ' operation to Integer.MaxValue. The serializer default in .NET Framework is 65536
             ' objects per message, and a reply with more objects fails to deserialize. The online
             ' path leaves the cap at whatever the configuration sets.
-            For Each EndpointDispatcherOperation As System.ServiceModel.Description.OperationDescription In m_Svc.Endpoint.Contract.Operations
-                Dim mxitm As System.ServiceModel.Description.DataContractSerializerOperationBehavior = EndpointDispatcherOperation.Behaviors.Find(Of System.ServiceModel.Description.DataContractSerializerOperationBehavior)()
+            For Each operation As System.ServiceModel.Description.OperationDescription In m_Svc.Endpoint.Contract.Operations
+                Dim dataContractBehavior As System.ServiceModel.Description.DataContractSerializerOperationBehavior = operation.Behaviors.Find(Of System.ServiceModel.Description.DataContractSerializerOperationBehavior)()
                 ' Operations that use XmlSerializer formatting carry no
                 ' DataContractSerializerOperationBehavior, so Find returns Nothing for them and
                 ' they are skipped.
-                If mxitm IsNot Nothing Then
-                    mxitm.MaxItemsInObjectGraph = Integer.MaxValue
+                If dataContractBehavior IsNot Nothing Then
+                    dataContractBehavior.MaxItemsInObjectGraph = Integer.MaxValue
                 End If
             Next
         End If

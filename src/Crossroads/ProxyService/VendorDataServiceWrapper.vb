@@ -52,12 +52,12 @@ Partial Public Class VendorDataServiceWrapper
         ' any clientCredentials settings in the endpoint's behavior configuration. It is discarded
         ' below, so credential settings written in the config file do not reach the calls; only
         ' what GetClientCredentials returns does.
-        Dim CC As System.ServiceModel.Description.ClientCredentials = m_Svc.ChannelFactory.Endpoint.Behaviors.Find(Of System.ServiceModel.Description.ClientCredentials)()
+        Dim existingCredentials As System.ServiceModel.Description.ClientCredentials = m_Svc.ChannelFactory.Endpoint.Behaviors.Find(Of System.ServiceModel.Description.ClientCredentials)()
         ' ClientBase already puts a ClientCredentials behavior on the endpoint when the client is
         ' built. An endpoint's behavior collection holds at most one behavior of each type, so the
         ' old one has to come out before the replacement goes in. Adding the new one first raises
         ' ArgumentException.
-        m_Svc.ChannelFactory.Endpoint.Behaviors.Remove(CC)
+        m_Svc.ChannelFactory.Endpoint.Behaviors.Remove(existingCredentials)
         ' This also runs on every rebuild after a fault, so a replacement client carries the same
         ' credentials as the first one. Skipping it on a rebuild would leave the new client with
         ' the credentials from configuration.
