@@ -20,7 +20,7 @@ Namespace Crossroads.ProxyService
         ''' <summary>
         ''' Creates the WCF service client.
         ''' </summary>
-        ''' <reimarks>Called by constructor and when state of svc = faulted</reimarks>
+        ''' <remarks>Called by constructor and when state of svc = faulted</remarks>
         Private Sub CreateServiceClient()
             ' Only the constructor and the faulted-state checks assign m_Svc, so it is never
             ' Nothing once construction completes. Each call builds a client from the named
