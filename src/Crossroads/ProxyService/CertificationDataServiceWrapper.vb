@@ -1200,7 +1200,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    ''' APA-24: Complete Presumptive Assessment for the woman and mark the certification as completed
+    ''' Complete Presumptive Assessment for the woman and mark the certification as completed
     ''' </summary>
     ''' <param name="mCertification"></param>
     ''' <remarks></remarks>
@@ -1210,7 +1210,7 @@ Public Class CertificationDataServiceWrapper
     End Sub
 
     ''' <summary>
-    ''' APA-24: Check whether the individual had a previous presumptive cert
+    ''' Check whether the individual had a previous presumptive cert
     ''' </summary>
     ''' <param name="WomanID"></param>
     ''' <returns></returns>
@@ -1867,7 +1867,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    ''' MTHP-2006: Function to Get risk contact for Application
+    ''' Function to Get risk contact for Application
     ''' </summary>
     ''' <param name="ApplicationID"></param>
     ''' <returns></returns>
@@ -2102,7 +2102,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    ''' MTHP-2006: Function to Add or Update RiskContact for Application (assign Risk Contact ID to Application's Risk Contact property!)
+    ''' Function to Add or Update RiskContact for Application (assign Risk Contact ID to Application's Risk Contact property!)
     ''' </summary>
     ''' <param name="ApplicationID"></param>
     ''' <param name="RiskContactID"></param>
@@ -2440,7 +2440,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    '''  Update Risk Code of type Health Form - MTHP-973
+    '''  Update Risk Code of type Health Form
     ''' </summary>
     ''' <param name="RiskCodeID"></param>
     ''' <param name="IsHighRisk"></param>
@@ -3118,7 +3118,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    ''' APA-13: Function to call the MAROModule to apply and update all MARO Participants
+    ''' Function to call the MAROModule to apply and update all MARO Participants
     ''' </summary>
     ''' <returns></returns>
     ''' <remarks></remarks>
@@ -3128,7 +3128,7 @@ Public Class CertificationDataServiceWrapper
     End Function
 
     ''' <summary>
-    ''' APA-95: Function to Update EDD
+    ''' Function to Update EDD
     ''' </summary>
     ''' <param name="ParticipantId"></param>
     ''' <param name="LatestEDD"></param>
