@@ -11,7 +11,7 @@ Namespace Crossroads.ProxyService.WCF
     Public Class SecurityClientMessageInspector
         Implements IClientMessageInspector
 
-        Private Const USERID_HTTP_HEADER As String = "UserID"
+        Private Const USERID_HEADER As String = "UserID"
         Private Const USERID_NAMESPACE As String = "Crossroads.Clinic.ViewModel"
 
         ''' <summary>
@@ -39,7 +39,7 @@ Namespace Crossroads.ProxyService.WCF
 
             ' This is a SOAP message header, not an HTTP header. mustUnderstand is False, so a
             ' service that does not process it does not fault.
-            UserIDheader = MessageHeader.CreateHeader(USERID_HTTP_HEADER, USERID_NAMESPACE, UserID, False, UserID.ToString, True)
+            UserIDheader = MessageHeader.CreateHeader(USERID_HEADER, USERID_NAMESPACE, UserID, False, UserID.ToString, True)
 
             If channel.State = CommunicationState.Faulted Then
             End If
